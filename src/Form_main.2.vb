@@ -1,0 +1,38 @@
+Imports System.IO
+Imports System.Text
+
+Partial Public Class Form_main
+    Inherits System.Windows.Forms.Form
+
+    Async Sub Savetofile()
+        Nameenter = InputBox(SaveAs)
+        NameTXT = "\" & Nameenter & ".txt"
+        ' The writer below opens in append mode, so deleting first is what stops a resave from
+        ' adding to the old contents.
+        If File.Exists(mydocpath & NameTXT) Then File.Delete(mydocpath & NameTXT)
+        If Nameenter = "" Or Nameenter = "\" Or Nameenter = "." Then
+            MessageBox.Show(Namenotvalid)
+            Exit Sub
+        End If
+        Dim ToTxt As New StringBuilder
+        ' One value per line after the header, in this fixed order; keep the order when adding or
+        ' moving fields.
+        ToTxt.AppendLine("Pneumatic use of air")
+        ToTxt.AppendLine(NOCBox.Text)
+        ToTxt.AppendLine(Cylinderlengthbox.Text)
+        ToTxt.AppendLine(Cylinderborebox.Text)
+        ToTxt.AppendLine(Roddiameterbox.Text)
+        ToTxt.AppendLine(Systempressurebox.Text)
+        ToTxt.AppendLine(Tubediameterbox.Text)
+        ToTxt.AppendLine(Tubelengthbox.Text)
+        ToTxt.AppendLine(CylinderSpeedBox.Text)
+        ToTxt.AppendLine(Strokesperminutebox.Text)
+        ToTxt.AppendLine(Hoursperdaybox.Text)
+        ToTxt.AppendLine(Workingdaysperyearbox.Text)
+        ToTxt.AppendLine(Costperm3box.Text)
+        ToTxt.AppendLine(kwperm3box.Text)
+        Using outputFile As New StreamWriter(mydocpath & NameTXT, True)
+            Await outputFile.WriteAsync(ToTxt.ToString()) 'Await command is the waiting for the file to be written and created.
+        End Using
+    End Sub
+End Class
