@@ -4,7 +4,7 @@ Imports System.Text
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form
 
-    Async Sub Savetofile()
+    Async Function SaveAsmessage() As Task
         Nameenter = InputBox(SaveAs)
         NameTXT = "\" & Nameenter & ".txt"
         ' The writer below opens in append mode, so deleting first is what stops a resave from
@@ -12,7 +12,7 @@ Partial Public Class Form_main
         If File.Exists(mydocpath & NameTXT) Then File.Delete(mydocpath & NameTXT)
         If Nameenter = "" Or Nameenter = "\" Or Nameenter = "." Then
             MessageBox.Show(Namenotvalid)
-            Exit Sub
+            Exit Function
         End If
         Dim ToTxt As New StringBuilder
         ' One value per line after the header, in this fixed order; keep the order when adding or
@@ -34,5 +34,5 @@ Partial Public Class Form_main
         Using outputFile As New StreamWriter(mydocpath & NameTXT, True)
             Await outputFile.WriteAsync(ToTxt.ToString()) 'Await command is the waiting for the file to be written and created.
         End Using
-    End Sub
+    End Function
 End Class

@@ -53,9 +53,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Parker() As System.Drawing.Bitmap
+        Friend ReadOnly Property Seldelio() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Parker", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Seldelio", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -63,9 +63,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property parker_ISO_bore_pneumatic_cylinder() As System.Drawing.Bitmap
+        Friend ReadOnly Property seldelio_ISO_bore_pneumatic_cylinder() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("parker-ISO-bore-pneumatic-cylinder", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("seldelio-ISO-bore-pneumatic-cylinder", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property

@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; the designer half shows the help text on kW per m3 and cost per kW in this fixed dialog.
+''' </summary>
+Public Class Costm3
+
+End Class
