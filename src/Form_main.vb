@@ -930,8 +930,8 @@ rensa:
 
         Costm3.Hide()
         Costm3Swe.Hide() 'Clean up window if needed
-        Costm3.Hide()
-        Costm3Swe.Hide()
+        Cspeed.Hide()
+        Cspeedswe.Hide()
     End Sub
 
     Private Sub CostM3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CostM3ToolStripMenuItem.Click
