@@ -7,8 +7,9 @@ Partial Public Class Form_main
     Async Function SaveAsmessage() As Task
         Nameenter = InputBox(SaveAs)
         NameTXT = "\" & Nameenter & ".txt"
-        ' The writer below opens in append mode, so deleting first is what stops a resave from
-        ' adding to the old contents.
+        ' Deleting first stops a resave from adding to the old contents. Under Mono the delete
+        ' does not find the file that MONO_IOMAP maps this path to, so the writer below opens
+        ' without append as well.
         If File.Exists(mydocpath & NameTXT) Then File.Delete(mydocpath & NameTXT)
         If Nameenter = "" Or Nameenter = "\" Or Nameenter = "." Then
             MessageBox.Show(Namenotvalid)
@@ -31,7 +32,7 @@ Partial Public Class Form_main
         ToTxt.AppendLine(Workingdaysperyearbox.Text)
         ToTxt.AppendLine(Costperm3box.Text)
         ToTxt.AppendLine(kwperm3box.Text)
-        Using outputFile As New StreamWriter(mydocpath & NameTXT, True)
+        Using outputFile As New StreamWriter(mydocpath & NameTXT, False)
             Await outputFile.WriteAsync(ToTxt.ToString()) 'Await command is the waiting for the file to be written and created.
         End Using
     End Function
