@@ -16,8 +16,8 @@ Friend Module TestUi
 
     Public ReadOnly WorkFolder As String = Path.Combine(Directory.GetCurrentDirectory(), "work")
     Public ReadOnly ProgramFolder As String = Path.Combine(WorkFolder, "C:", "Pneumatic_use_of_air")
-    ''' <summary>The text of the last dialog that Answer closed.</summary>
-    Public DialogText As String
+    ''' <summary>The texts of the dialogs that Answer closed, in turn.</summary>
+    Public Dialogs As List(Of String)
 
     Sub Run(body As Action(Of Form_main))
         Dim failure As Exception = Nothing
@@ -85,25 +85,27 @@ Friend Module TestUi
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialog from a timer on the UI thread: an InputBox gets the reply,
-    ''' a MessageBox is closed; its text is kept in DialogText.
+    ''' Answers the next modal dialogs in turn from a timer on the UI thread: an InputBox gets its
+    ''' reply, a MessageBox is closed (its reply is not used). Each dialog's text goes to Dialogs.
     ''' </summary>
-    Sub Answer(Optional reply As String = Nothing)
-        DialogText = Nothing
+    Sub Answer(ParamArray replies() As String)
+        Dialogs = New List(Of String)
+        Dim last As Form = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal)
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal AndAlso w IsNot last)
                 If dialog Is Nothing Then Exit Sub
-                timer.Dispose()
+                last = dialog
                 Dim box = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
                 If box Is Nothing Then
-                    DialogText = CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog))
+                    Dialogs.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
                 Else
-                    DialogText = dialog.Controls.OfType(Of Label)().First().Text
-                    box.Text = reply
+                    Dialogs.Add(dialog.Controls.OfType(Of Label)().First().Text)
+                    box.Text = replies(Dialogs.Count - 1)
                 End If
                 dialog.DialogResult = DialogResult.OK
+                If Dialogs.Count = replies.Length Then timer.Dispose()
             End Sub
         timer.Start()
     End Sub
