@@ -95,7 +95,8 @@ Public Class Form_main
             ' N times m/s gives W, and dividing by 1000 gives kW. With the defaults, 1965.96 * 0.5
             ' / 1000 * 1 = about 0.983 kW.
             kw = ((Ftot * CDec(CylinderSpeedBox.Text)) / 1000) * CDec(NOCBox.Text)
-            ' Strokes per year again, as the air block that also sets it is skipped without the tube sizes.
+            ' Strokes per year again: the air block that also sets them is skipped without the
+            ' tube sizes.
             QStroke_year = CDec(Strokesperminutebox.Text) * 60 * CDec(Hoursperdaybox.Text) * CDec(Workingdaysperyearbox.Text)
             timeforonestrock = CDec(CylinderSpeedBox.Text) * ((CDec(Cylinderlengthbox.Text) * 2) / 1000)
             timetoth = timeforonestrock * QStroke_year / 3600
