@@ -44,6 +44,10 @@ Friend Module TestUi
             End Sub)
         ui.Start()
         ui.Join()
+        ' Mono's libgdiplus is not safe when the finalizer frees fonts beside a UI thread, or all at once
+        ' when the domain closes (xunit.runner.json keeps the tests in the default domain).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
