@@ -107,9 +107,14 @@ Public Class Form_main
             kwh = (timetoth * kw) / (CDec(Procent.Text) / 100)
             kW_year_box.Text = FormatNumber(kwh, 2, True, True, True)
             kW_mon_box.Text = FormatNumber((kwh / 12), 2, True, True, True)
-            Elkost = kwh * CDec(Costperm3box.Text)
-            EL_year_cost_box.Text = FormatNumber(Elkost, 2, True, True, True)
-            EL_mon_cost_box.Text = FormatNumber((Elkost / 12), 2, True, True, True)
+            If Costperm3box_ok = True Then
+                Elkost = kwh * CDec(Costperm3box.Text)
+                EL_year_cost_box.Text = FormatNumber(Elkost, 2, True, True, True)
+                EL_mon_cost_box.Text = FormatNumber((Elkost / 12), 2, True, True, True)
+            Else
+                EL_year_cost_box.Text = ""
+                EL_mon_cost_box.Text = ""
+            End If
 
         End If
 

@@ -69,4 +69,15 @@ Public Class RuleTests
                 Assert.Equal("", f.TotCostbox_Mon.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Sub The_electromechanical_cost_needs_the_cost_input_and_the_kWh_does_not()
+        Run(Sub(f)
+                f.Costperm3box.Text = ""
+                f.CalculateBox.PerformClick()
+                Assert.Equal("145,63", Result(f.kW_year_box))
+                Assert.Equal("", f.EL_year_cost_box.Text)
+                Assert.Equal("", f.EL_mon_cost_box.Text)
+            End Sub)
+    End Sub
 End Class
