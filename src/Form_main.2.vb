@@ -7,14 +7,14 @@ Partial Public Class Form_main
     Async Function SaveAsmessage() As Task
         Nameenter = InputBox(SaveAs)
         NameTXT = "\" & Nameenter & ".txt"
-        ' Deleting first stops a resave from adding to the old contents. Under Mono the delete
-        ' does not find the file that MONO_IOMAP maps this path to, so the writer below opens
-        ' without append as well.
-        If File.Exists(mydocpath & NameTXT) Then File.Delete(mydocpath & NameTXT)
         If Nameenter = "" Or Nameenter = "\" Or Nameenter = "." Then
             MessageBox.Show(Namenotvalid)
             Exit Function
         End If
+        ' Deleting first stops a resave from adding to the old contents. Under Mono the delete
+        ' does not find the file that MONO_IOMAP maps this path to, so the writer below opens
+        ' without append as well.
+        If File.Exists(mydocpath & NameTXT) Then File.Delete(mydocpath & NameTXT)
         Dim ToTxt As New StringBuilder
         ' One value per line after the header, in this fixed order; keep the order when adding or
         ' moving fields.
