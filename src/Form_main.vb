@@ -98,11 +98,11 @@ Public Class Form_main
             ' Strokes per year again: the air block that also sets them is skipped without the
             ' tube sizes.
             QStroke_year = CDec(Strokesperminutebox.Text) * 60 * CDec(Hoursperdaybox.Text) * CDec(Workingdaysperyearbox.Text)
-            timeforonestrock = CDec(CylinderSpeedBox.Text) * ((CDec(Cylinderlengthbox.Text) * 2) / 1000)
+            timeforonestrock = ((CDec(Cylinderlengthbox.Text) * 2) / 1000) / CDec(CylinderSpeedBox.Text)
             timetoth = timeforonestrock * QStroke_year / 3600
 
             ' Procent is the drive efficiency in percent, and dividing by it raises the energy
-            ' drawn. With the defaults the result is about 145.6 kWh a year. Procent only ever
+            ' drawn. With the defaults the result is about 582.5 kWh a year. Procent only ever
             ' holds 80 to 100 (the trackbar range), so the divisor stays between 0.8 and 1.0.
             kwh = (timetoth * kw) / (CDec(Procent.Text) / 100)
             kW_year_box.Text = FormatNumber(kwh, 2, True, True, True)

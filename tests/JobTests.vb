@@ -47,12 +47,12 @@ Public Class JobTests
     Sub Electromechanical_energy_follows_the_efficiency_track_bar()
         Run(Sub(f)
                 f.CalculateBox.PerformClick()
-                Assert.Equal("145,63", Result(f.kW_year_box))
-                Assert.Equal("12,14", Result(f.kW_mon_box))
-                Assert.Equal("145,63", Result(f.EL_year_cost_box))
+                Assert.Equal("582,50", Result(f.kW_year_box))
+                Assert.Equal("48,54", Result(f.kW_mon_box))
+                Assert.Equal("582,50", Result(f.EL_year_cost_box))
                 Slide(f, 80)
                 Assert.Equal("80", f.Procent.Text)
-                Assert.Equal("163,83", Result(f.kW_year_box))
+                Assert.Equal("655,32", Result(f.kW_year_box))
             End Sub)
     End Sub
 

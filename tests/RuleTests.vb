@@ -55,7 +55,7 @@ Public Class RuleTests
                 f.CalculateBox.PerformClick()
                 Assert.Equal("", f.M3_YearBox.Text)
                 Assert.Equal("", f.TotCostbox.Text)
-                Assert.Equal("145,63", Result(f.kW_year_box))
+                Assert.Equal("582,50", Result(f.kW_year_box))
             End Sub)
     End Sub
 
@@ -75,7 +75,7 @@ Public Class RuleTests
         Run(Sub(f)
                 f.Costperm3box.Text = ""
                 f.CalculateBox.PerformClick()
-                Assert.Equal("145,63", Result(f.kW_year_box))
+                Assert.Equal("582,50", Result(f.kW_year_box))
                 Assert.Equal("", f.EL_year_cost_box.Text)
                 Assert.Equal("", f.EL_mon_cost_box.Text)
             End Sub)
