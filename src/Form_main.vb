@@ -201,7 +201,6 @@ Public Class Form_main
         ElseIf CDec(Cylinderborebox.Text) > 0 And CDec(Cylinderborebox.Text) < 500 Then
             Cylinderborebox_ok = True
             Cylinderborebox.BackColor = Color.LightGreen
-            Calculation()
 
         Else
             Cylinderborebox.BackColor = Color.OrangeRed
@@ -220,14 +219,13 @@ Public Class Form_main
 
         End If
 
-        ' A rod that failed earlier is accepted again once the bore is larger. A rod equal to the
-        ' bore is neither rejected above nor accepted here.
+        ' A rod that failed earlier is accepted again once the bore is larger, if it is inside its
+        ' own range. A rod equal to the bore is neither rejected above nor accepted here.
         If Roddiameterbox_ok = False And IsNumeric(Roddiameterbox.Text) = True And IsNumeric(Cylinderborebox.Text) = True Then
 
-            If CDec(Roddiameterbox.Text) < CDec(Cylinderborebox.Text) Then
+            If CDec(Roddiameterbox.Text) < CDec(Cylinderborebox.Text) And CDec(Roddiameterbox.Text) > 0 And CDec(Roddiameterbox.Text) < 400 Then
 
                 Roddiameterbox.BackColor = Color.LightGreen
-                Calculation()
                 Roddiameterbox_ok = True
 
             End If
@@ -235,6 +233,8 @@ Public Class Form_main
 
         End If
 
+        ' Calculation runs once the rod has been checked against the new bore.
+        If Cylinderborebox_ok = True Then Calculation()
 
     End Sub
     Private Sub Roddiameterbox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Roddiameterbox.Validating
@@ -251,7 +251,6 @@ Public Class Form_main
         ElseIf CDec(Roddiameterbox.Text) > 0 And CDec(Roddiameterbox.Text) < 400 Then
             Roddiameterbox_ok = True
             Roddiameterbox.BackColor = Color.LightGreen
-            Calculation()
 
         Else
             Roddiameterbox.BackColor = Color.OrangeRed
@@ -267,6 +266,8 @@ Public Class Form_main
                 Roddiameterbox_ok = False
             End If
         End If
+        ' Calculation runs only for a rod that is no wider than the bore.
+        If Roddiameterbox_ok = True Then Calculation()
 
 
     End Sub

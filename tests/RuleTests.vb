@@ -36,15 +36,21 @@ Public Class RuleTests
     <Fact>
     Sub A_rod_wider_than_the_bore_is_refused_until_the_bore_grows()
         Run(Sub(f)
-                Enter(f, f.Cylinderborebox, "68")
+                f.CalculateBox.PerformClick()
                 Enter(f, f.Roddiameterbox, "80")
                 Assert.Equal(Color.OrangeRed, f.Roddiameterbox.BackColor)
+                Assert.Equal("24 912,51", Result(f.M3_YearBox))
                 Enter(f, f.Cylinderborebox, "100")
                 Assert.Equal(Color.LightGreen, f.Roddiameterbox.BackColor)
+                Assert.Equal("38 765,18", Result(f.M3_YearBox))
                 Enter(f, f.Cylinderborebox, "50")
                 Assert.Equal(Color.OrangeRed, f.Roddiameterbox.BackColor)
+                Assert.Equal("", f.M3_YearBox.Text)
                 Enter(f, f.Roddiameterbox, "50")
                 Assert.Equal(Color.LightGreen, f.Roddiameterbox.BackColor)
+                Enter(f, f.Roddiameterbox, "0")
+                Enter(f, f.Cylinderborebox, "100")
+                Assert.Equal(Color.OrangeRed, f.Roddiameterbox.BackColor)
             End Sub)
     End Sub
 
