@@ -12,8 +12,8 @@ Public Class Form_main
     Dim Costperm3box_ok As Boolean = False, CylinderSpeed_ok As Boolean = False, kwperm3_ok As Boolean = False
     Dim Q1out As Decimal, Q1in As Decimal, QStroke_year As Decimal, Qtot As Decimal, QCost As Decimal
     ''' <summary>
-    ''' namearray has 26 slots (0 to 25). Direc writes one slot per .txt file, so the folder can
-    ''' list at most 26 files.
+    ''' namearray has 26 slots (0 to 25), made anew for each Load. Direc writes one slot per .txt
+    ''' file and grows the array when the folder holds more files.
     ''' </summary>
     Dim Nameenter As String, NameTXT As String, mydocpath As String, namearray(25) As String, SaveAs As String = "Save As", Namenotvalid As String = "Name not valid", Therearenofiles As String = "There are no files"
     Dim notavalidfile As String = "Not a valid file"
@@ -659,6 +659,7 @@ Public Class Form_main
     End Sub
 
     Private Sub LoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
+        ReDim namearray(25)
         Direc(namearray)
 
         For index = 0 To namearray.GetUpperBound(0)
@@ -680,7 +681,7 @@ Public Class Form_main
 
         End If
     End Sub
-    Public Shared Sub Direc(ByVal args() As String)
+    Public Shared Sub Direc(ByRef args() As String)
 
         Dim i As Integer = 0
 
@@ -695,6 +696,7 @@ Public Class Form_main
             Dim fn As String = fileitem.Name
             Dim fs As Long = fileitem.Length
             Dim fd As DateTime = fileitem.CreationTime
+            If i > args.GetUpperBound(0) Then ReDim Preserve args(i)
             ' Drops the 4 characters of ".txt"; the name is appended again when the file is
             ' opened.
             args(i) = fn.Substring(0, fn.Length - 4)
@@ -765,7 +767,8 @@ Public Class Form_main
 
 
         ' Setting Text does not raise Validating, so the loaded values are neither checked nor
-        ' calculated here. Results update after Calculate is pressed or each box is left.
+        ' calculated here. Results update after Calculate is pressed or each box is left; until
+        ' then the flags below are False, so Calculation trusts none of the loaded text.
         NOCBox.Text = NOC
         Cylinderlengthbox.Text = Cylinderlengt
         Cylinderborebox.Text = Cylinderbore
@@ -781,6 +784,19 @@ Public Class Form_main
         Workingdaysperyearbox.Text = Workingdaysperyear
         Costperm3box.Text = Costperm3
         kwperm3box.Text = kwperm3
+        Number_of_cylinders_ok = False
+        Cylinderlengthbox_ok = False
+        Cylinderborebox_ok = False
+        Roddiameterbox_ok = False
+        Systempressurebox_ok = False
+        Tubediameterbox_ok = False
+        Tubelengthbox_ok = False
+        CylinderSpeed_ok = False
+        Strokesperminutebox_ok = False
+        Hoursperdaybox_ok = False
+        Workingdaysperyearbox_ok = False
+        Costperm3box_ok = False
+        kwperm3_ok = False
 
 rensa:
         LoadBox.Items.Clear()

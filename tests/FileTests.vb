@@ -72,6 +72,23 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Sub Load_lists_more_than_26_files_and_trusts_no_loaded_value()
+        Run(Sub(f)
+                f.CalculateBox.PerformClick()
+                For i = 1 To 27
+                    Write("set" & i, "Pneumatic use of air", "1", "fast")
+                Next
+                f.LoadToolStripMenuItem.PerformClick()
+                Assert.Equal(27, f.LoadBox.Items.Count)
+                f.LoadBox.SelectedItem = "set27"
+                f.Button1.PerformClick()
+                Assert.Equal("fast", f.Cylinderlengthbox.Text)
+                Slide(f, 80)
+                Assert.Equal("", f.M3_YearBox.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Load_refuses_a_file_without_the_header()
         Run(Sub(f)
                 Write("notes", {"Shopping list"}.Concat(Small).ToArray())
