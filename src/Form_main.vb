@@ -694,8 +694,6 @@ Public Class Form_main
         For Each fileitem In d.GetFiles("*.txt")
 
             Dim fn As String = fileitem.Name
-            Dim fs As Long = fileitem.Length
-            Dim fd As DateTime = fileitem.CreationTime
             If i > args.GetUpperBound(0) Then ReDim Preserve args(i)
             ' Drops the 4 characters of ".txt"; the name is appended again when the file is
             ' opened.
